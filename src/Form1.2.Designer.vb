@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GörevYöneticiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox20 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
+    Friend WithEvents SysOzelliklerBILADILLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SysOZKorumaLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SysOZGlişmşLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SysOzDonanımLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents IntOzellikGNLLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SysYapılanmaLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SysBilgisiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SysGuvenlikMrkLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox34 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox26 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox29 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox79 As System.Windows.Forms.PictureBox
+    Friend WithEvents ErişimKolaylığıLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents BlutoothDsyAktarLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents EkranÇözünürlüğüLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox65 As System.Windows.Forms.PictureBox
+    Friend WithEvents CalışmaKlasorlLLb As System.Windows.Forms.LinkLabel
+    Friend WithEvents EkranKlavyesiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents UzaktanErişimLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents GüçSeçenekleriLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox47 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox58 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents AğBağlantılarıLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents GüvenlikDuvarıLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents DiskBölümleLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents DiskTemizleLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents DiskBirleştirLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox75 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox76 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox71 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox69 As System.Windows.Forms.PictureBox
+    Friend WithEvents SunucuAdresiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents IpVeMacAdresiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents KomutistemiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DonanımEklShLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents ISCSıLblLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents ODBCLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents NotePadLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents BuyutucuLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents UzakBglntLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PaintLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents MSDestekLinLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents AygıtYntLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents GecerliKullSertfLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SertifikalarLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents AzmanLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents KonsolLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents YazıcıKullLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents YerBilgisiLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents AgBaglantiLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents OyunKmndLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents BolgeLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents BluetoothveChzLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents WinDefenderLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PlatformModuluLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents SQLServerLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents HizmetlerLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents YazdırmaYontciLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents İlkeSonuçLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PerformLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents YerelKullGrpLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents YerelGrpLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents FareLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox43 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox40 As System.Windows.Forms.PictureBox
+    Friend WithEvents WordLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox60 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox57 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox56 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox55 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox54 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox53 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox52 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox51 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox50 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox49 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox48 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox46 As System.Windows.Forms.PictureBox
+End Class

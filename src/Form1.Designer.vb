@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ımageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents SilBtn As System.Windows.Forms.Button
+    Friend WithEvents LblSecilenLink As System.Windows.Forms.Label
+    Friend WithEvents KlasorGosterFBD As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents LinkPic As System.Windows.Forms.PictureBox
+    Friend WithEvents ImageLstView As System.Windows.Forms.ImageList
+    Friend WithEvents TumProgramBtn As System.Windows.Forms.Button
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents CokluDsyYukle As System.Windows.Forms.Button
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents DsyAdiCol As System.Windows.Forms.ColumnHeader
+    Friend WithEvents DsyYoluCol As System.Windows.Forms.ColumnHeader
+    Friend WithEvents IkonluLstPanel As System.Windows.Forms.Panel
+    Friend WithEvents KayanMnTab As System.Windows.Forms.TabPage
+    Friend WithEvents imUstSol As System.Windows.Forms.ImageList
+    Friend WithEvents imUstAlt As System.Windows.Forms.ImageList
+    Friend WithEvents tsUstToolTipBar As System.Windows.Forms.ToolStrip
+    Friend WithEvents TsSYSMn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TsIkonMN As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TsRadioBtnMN As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TsSeçeneklerMN As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TsHkkMN As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CevirBtnMN As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ComboTS As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ımageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents LblMnSys As System.Windows.Forms.LinkLabel
+    Friend WithEvents PanelSySPro As System.Windows.Forms.Panel
+    Friend WithEvents LblDiskİşlem As System.Windows.Forms.LinkLabel
+    Friend WithEvents PanelDiskİşleri As System.Windows.Forms.Panel
+    Friend WithEvents LblBileşenHzm As System.Windows.Forms.LinkLabel
+    Friend WithEvents PanelBileşenHzm As System.Windows.Forms.Panel
+    Friend WithEvents ExeProLinkLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PanelEXEMSCPro As System.Windows.Forms.Panel
+    Friend WithEvents LblCpl As System.Windows.Forms.LinkLabel
+    Friend WithEvents KynTimer1 As System.Windows.Forms.Timer
+    Friend WithEvents KynTimer2 As System.Windows.Forms.Timer
+    Friend WithEvents KynTimer3 As System.Windows.Forms.Timer
+    Friend WithEvents KynTimer4 As System.Windows.Forms.Timer
+    Friend WithEvents KynTimer5 As System.Windows.Forms.Timer
+    Friend WithEvents PanelCPL As System.Windows.Forms.Panel
+    Friend WithEvents DeoplananParolaLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents KullHesaplarıLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents HesapParolaLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents AygıtYöneticiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents UACLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox74 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox27 As System.Windows.Forms.PictureBox
+    Friend WithEvents BilgsyaraYönetimiLLbl As System.Windows.Forms.LinkLabel
+    Friend WithEvents KlasörSeçenekleriLLbl As System.Windows.Forms.LinkLabel
+End Class
