@@ -129,6 +129,7 @@ Partial Public Class Form1
         ' The setting is stored as the text of a Boolean. The default "False" leaves CheckBox1
         ' unchecked on first run.
         CheckBox1.Checked = CBool(GetSetting(Application.ProductName, Application.ProductName, "Bar Yönü", CStr(False)))
+        TabControl1.SelectedIndex = GetSetting(Application.ProductName, Application.ProductName, "Tab index", CStr(0))
     End Sub
 
 #Region "Form1 - Tab1 = Sistem Programları"
@@ -546,7 +547,7 @@ Partial Public Class Form1
     End Function
     Private Sub TumProgramBtn_Click(sender As Object, e As EventArgs) Handles TumProgramBtn.Click
         Try
-            Dim klsr As New FolderBrowserDialog
+            Dim klsr As FolderBrowserDialog = KlasorGosterFBD
             klsr.RootFolder = System.Environment.SpecialFolder.Desktop
 
             If klsr.ShowDialog = DialogResult.OK Then

@@ -183,7 +183,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabControl1_KeyDown(sender As Object, e As KeyEventArgs) Handles TabControl1.KeyDown
-        If e.KeyCode = (Keys.X Or Keys.Control) Then
+        If e.KeyData = (Keys.X Or Keys.Control) Then
             Dim SubTduyuru As String
             SubTduyuru = Application.StartupPath & "\BiosHelp.chm"
             System.Diagnostics.Process.Start(SubTduyuru)
