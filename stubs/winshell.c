@@ -1,8 +1,9 @@
 /*
  * Stand-in for the Windows shell (not part of the program): an LD_PRELOAD library for
  * Mono on Linux. What Windows would open by the shell - a URL, a path with a drive letter
- * (C:\...), a data file opened by association (.lnk .vbs .chm .cpl .msc), a shell folder
- * (GodMode.{CLSID}) or a plain folder - Mono cannot start. This library makes such a target
+ * (C:\..., which Mono may pass on as /Windows/...), a data file opened by association
+ * (.lnk .vbs .chm .cpl .msc), a shell folder (GodMode.{CLSID}) or a plain folder - Mono
+ * cannot start. This library makes such a target
  * look like an existing executable file and turns its execve into a call of the logger
  * "winshell" that lies beside this library, which writes one line to $WINSHELL_LOG.
  * Build: gcc -shared -fPIC -o libwinshell.so winshell.c -ldl
@@ -33,6 +34,8 @@ static const char *windows_target(const char *path)
         if ((p == path || p[-1] == '/') && ((*p | 32) >= 'a' && (*p | 32) <= 'z')
             && p[1] == ':' && (p[2] == '\\' || p[2] == '/'))
             return p;
+    if (strncasecmp(path, "/windows/", 9) == 0)    /* Mono turns C:\Windows\x into /Windows/x */
+        return path;
     if (strstr(path, ".{") != NULL)
         return path;
     n = strlen(path);
@@ -49,13 +52,23 @@ static void fake_stat(struct stat *st)
     st->st_nlink = 1;
 }
 
+/* A folder that Mono has just checked as a program to start: its next stat answers "file". */
+static __thread char folder_to_open[PATH_MAX];
+
 int access(const char *path, int mode)
 {
     static int (*real)(const char *, int);
-    if (!real)
+    static int (*real_stat)(const char *, struct stat *);
+    struct stat st;
+    if (!real) {
         real = dlsym(RTLD_NEXT, "access");
-    if (real(path, mode) == 0)
+        real_stat = dlsym(RTLD_NEXT, "stat");
+    }
+    if (real(path, mode) == 0) {
+        if ((mode & X_OK) && strlen(path) < PATH_MAX && real_stat(path, &st) == 0 && S_ISDIR(st.st_mode))
+            strcpy(folder_to_open, path);
         return 0;
+    }
     if (windows_target(path)) {
         errno = 0;
         return 0;
@@ -69,6 +82,11 @@ int access(const char *path, int mode)
         static int (*real)(const char *, type *);                     \
         if (!real)                                                    \
             real = dlsym(RTLD_NEXT, #name);                           \
+        if (path && strcmp(path, folder_to_open) == 0) {              \
+            folder_to_open[0] = 0;                                    \
+            fake_stat((struct stat *)st);                             \
+            return 0;                                                 \
+        }                                                             \
         if (real(path, st) == 0)                                      \
             return 0;                                                 \
         if (windows_target(path)) {                                   \
