@@ -3,7 +3,7 @@ Public Class KayanMenuTestleri
 
     <Fact>
     Sub Paneller_BirSeferdeBiriSecilenAdimlaAcilir()
-        ' Sekme hiç gösterilmeden sürülür: Mono'da (X11) 0 px iken penceresi yapılan bir panel 1 px okunur.
+        ' Sekme hiç gösterilmeden sürülür: Mono'nun X11 sürücüsü 0 px pencere tutamaz (README).
         Ac()
         Dim paneller = {f.PanelSySPro, f.PanelDiskİşleri, f.PanelBileşenHzm, f.PanelEXEMSCPro, f.PanelCPL}
         Dim yalniz = Function(p As Panel, boy As Integer) Bekle(Function() p.Height = boy AndAlso paneller.All(Function(q) q Is p OrElse q.Height = 0))
