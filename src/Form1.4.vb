@@ -308,7 +308,7 @@ Partial Public Class Form1
 
     Private Sub GecerliKullSertfLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles GecerliKullSertfLinkLbl.LinkClicked
         Try
-            Process.Start("rstrui.exe") 'Geçerli Kullanıcı Sertifikaları
+            Process.Start("certmgr.msc") 'Geçerli Kullanıcı Sertifikaları
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -316,7 +316,7 @@ Partial Public Class Form1
 
     Private Sub AygıtYntLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AygıtYntLinkLbl.LinkClicked
         Try
-            Dim AygıtYontLaunc As New ProcessStartInfo("fsmgmt.msc") 'Aygıt Yöneticisi
+            Dim AygıtYontLaunc As New ProcessStartInfo("devmgmt.msc") 'Aygıt Yöneticisi
             Process.Start(AygıtYontLaunc)
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)

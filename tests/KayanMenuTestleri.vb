@@ -43,15 +43,17 @@ Public Class KayanMenuTestleri
         Ac()
         ' Ağ bağlantısına bakan üç bağlantı AgVeHakkindaTestleri'nde.
         Dim agli = {f.IPAdresiGörLLbl, f.IpVeMacAdresiLLbl, f.SunucuAdresiLLbl}
-        Dim sayi = 0
+        Dim baslayan As New Dictionary(Of String, String)
         For Each p In {f.PanelSySPro, f.PanelDiskİşleri, f.PanelBileşenHzm, f.PanelEXEMSCPro, f.PanelCPL}
             For Each l In p.Controls.OfType(Of LinkLabel)().Except(agli)
                 KayitSil()
                 Assert.Equal(0, Yanitla(DialogResult.OK, Sub() Tikla(l)))
                 Assert.True(Bekle(Function() Satirlar().Length = 1), l.Name & " başlatmadı")
-                sayi += 1
+                baslayan(l.Name) = Satirlar()(0)
             Next
         Next
-        Assert.Equal(81, sayi)
+        Assert.Equal(81, baslayan.Count)
+        Assert.EndsWith("certmgr.msc", baslayan("GecerliKullSertfLinkLbl"))
+        Assert.EndsWith("devmgmt.msc", baslayan("AygıtYntLinkLbl"))
     End Sub
 End Class
