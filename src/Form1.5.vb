@@ -22,14 +22,21 @@ Partial Public Class Form1
     End Sub
     ' Windows Aktivasyonu İşlemi
     Private Sub WinEtkinleştirLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles WinEtkinleştirLLbl.LinkClicked
-        ' There is no Try here, so a failed start raises the exception out of the click handler.
-        Dim sAppUrl As New ProcessStartInfo("C:\windows\system32\slui.exe")
-        Process.Start(sAppUrl)
+        Try
+            Dim sAppUrl As New ProcessStartInfo("C:\windows\system32\slui.exe")
+            Process.Start(sAppUrl)
+        Catch ex As System.Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
     ' Windows Antivirüs Taraması Smile
     Private Sub KÖtüAmçProTemzlmLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles KÖtüAmçProTemzlmLLbl.LinkClicked
-        Dim sAppUrl As New ProcessStartInfo("C:\windows\system32\MRT-KB890830.exe")
-        Process.Start(sAppUrl)
+        Try
+            Dim sAppUrl As New ProcessStartInfo("C:\windows\system32\MRT.exe")
+            Process.Start(sAppUrl)
+        Catch ex As System.Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
     Private Sub TmrKY_Tick(sender As Object, e As EventArgs) Handles TmrKY.Tick
         ' Static keeps the value between ticks. Each time the label leaves the top, it steps
@@ -149,10 +156,11 @@ Partial Public Class Form1
         Dim secilenIndex As Integer
         Dim secilenler As ListView.SelectedIndexCollection = ListView1.SelectedIndices
 
-        For Each secilenIndex In secilenler
+        ' From the highest index down, so the indexes still to remove stay valid.
+        For Each secilenIndex In secilenler.Cast(Of Integer).OrderByDescending(Function(s) s).ToArray()
             ListView1.Items.RemoveAt(secilenIndex)
         Next
-        ' After the loop this holds the last removed index. The previous row gets selected,
+        ' After the loop this holds the lowest removed index. The previous row gets selected,
         ' clamped to 0, so removing row 3 selects row 2 and removing row 0 selects the new row 0.
         If secilenIndex = 0 Then secilenIndex = 0
         secilenIndex -= 1

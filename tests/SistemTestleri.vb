@@ -101,6 +101,6 @@ Public Class SistemTestleri
         Tikla(f.WinEtkinleştirLLbl)
         Baslatildi("slui.exe")
         Tikla(f.KÖtüAmçProTemzlmLLbl)
-        Baslatildi("MRT-KB890830.exe")
+        Baslatildi("MRT.exe")
     End Sub
 End Class
