@@ -55,6 +55,7 @@ Partial Public Class Form1
 
         key = Registry.CurrentUser.CreateSubKey(subKey)
         key.GetValue("DisableTaskMgr", 0)
+        key.Close()
 
         KeyPreview = True
         Me.Text = "WIN10 UYGULAMALARI- V." + Application.ProductVersion
@@ -264,6 +265,7 @@ Partial Public Class Form1
     Private Sub ListedenYukle()
 
         Cursor.Current = Cursors.AppStarting
+        Dim xdoc As XmlTextReader = Nothing
         Try
 
             ' While yükle is False, the list always comes from XML\Acil Programları.xml under the
@@ -281,7 +283,7 @@ Partial Public Class Form1
                 VarsayilanYol = OpenFileDialog1.FileName
             End If
             Dsy_mi_Dzn_mi = False
-            Dim xdoc As XmlTextReader = New XmlTextReader(VarsayilanYol)
+            xdoc = New XmlTextReader(VarsayilanYol)
             ' With no resolver, DTD and external entity references in the XML are not fetched.
             xdoc.XmlResolver = Nothing
             xdoc.MoveToContent()
@@ -320,8 +322,8 @@ Partial Public Class Form1
 
                                 Dim item As ListViewItem = ListView1.Items.Add(aTemp, GetIcon(xdoc.Value, imageList1))
                                 intIndex += 1
-                                ' LinkPic ends up showing the icon of the last path added.
-                                LinkPic.Image = Icon.ExtractAssociatedIcon(xdoc.Value).ToBitmap
+                                ' LinkPic ends up showing the icon of the last existing path added.
+                                If File.Exists(xdoc.Value) Then LinkPic.Image = Icon.ExtractAssociatedIcon(xdoc.Value).ToBitmap
                                 item.SubItems.Add(xdoc.Value)
 
                                 ' RecBasla is reset only when a row was added. A skipped
@@ -331,11 +333,12 @@ Partial Public Class Form1
                         End If
                 End Select
             Loop
-            ' Any error, such as a missing file or bad XML, lands in the empty Catch. Rows added
-            ' before the error stay in the list.
+            ' Any error, such as a missing file or bad XML, is shown and the reader closed. Rows
+            ' added before the error stay in the list.
             xdoc.Close()
         Catch ex As Exception
-
+            If xdoc IsNot Nothing Then xdoc.Close()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -558,9 +561,20 @@ Partial Public Class Form1
                 Dim di = New DirectoryInfo(klsr.SelectedPath)
                 DsyAdiCol.Text = IO.Path.GetFileName(klsr.SelectedPath)
 
-                ' AllDirectories walks every subfolder. One unreadable subfolder throws, and the
-                ' empty Catch drops the whole scan.
-                Dim dosyalar As FileInfo() = di.GetFiles("*.exe", SearchOption.AllDirectories)
+                ' Every subfolder is read on its own, so one that can't be read is skipped and
+                ' the rest still loads.
+                Dim dosyalar As New List(Of FileInfo)
+                Dim klasorler As New Queue(Of DirectoryInfo)({di})
+                Do While klasorler.Count > 0
+                    Dim klasor As DirectoryInfo = klasorler.Dequeue()
+                    Try
+                        dosyalar.AddRange(klasor.GetFiles("*.exe"))
+                        For Each altKlasor As DirectoryInfo In klasor.GetDirectories()
+                            klasorler.Enqueue(altKlasor)
+                        Next
+                    Catch ex As UnauthorizedAccessException
+                    End Try
+                Loop
                 For Each dosya As FileInfo In dosyalar
                     If dosya.FullName = "'unins*.exe" Then
                         MsgBox(dosya.FullName)

@@ -99,7 +99,7 @@ Partial Public Class Form1
     Public Sub Listeyikaydet()
         ' After a save DsyAdiCol holds the full path, not just the file name.
         DsyAdiCol.Text = VarsayilanYol
-        Dim xmlYazici As XmlTextWriter
+        Dim xmlYazici As XmlTextWriter = Nothing
         Try
 
             xmlYazici = New XmlTextWriter(VarsayilanYol, System.Text.Encoding.UTF8)
@@ -131,6 +131,7 @@ Partial Public Class Form1
                 .Close()
             End With
         Catch ex As Exception
+            If xmlYazici IsNot Nothing Then xmlYazici.Close()
             Debug.WriteLine(ex.Message)
             MessageBox.Show(ex.Message)
             Debug.WriteLine(ex.StackTrace)
@@ -150,13 +151,14 @@ Partial Public Class Form1
     End Sub
     Private Sub ListeYukle()
         Cursor.Current = Cursors.AppStarting
+        Dim xmlOkuyucu As XmlTextReader = Nothing
         Try
             ListView1.Items.Clear()
             ' True only right after EXEListEkleBtn, so later calls reload from the existing
             ' VarsayilanYol.
             If Dsy_mi_Dzn_mi = True Then VarsayilanYol = OpenFileDialog1.FileName
             Dsy_mi_Dzn_mi = False
-            Dim xmlOkuyucu As XmlTextReader = New XmlTextReader(VarsayilanYol)
+            xmlOkuyucu = New XmlTextReader(VarsayilanYol)
             ' With no resolver, external DTDs and entities named in the file are not fetched.
             xmlOkuyucu.XmlResolver = Nothing
             ' Positions on the root element; the first Read below moves past it.
@@ -210,9 +212,9 @@ Partial Public Class Form1
                             Dim item As ListViewItem = ListView1.Items.Add(sDosyaAdi, GetIcon(xmlOkuyucu.Value, imageList1))
 
                             intIndex += 1
-                            ' Throws for a path that does not exist, which ends the whole load
-                            ' through the Catch; rows added before it stay in the list.
-                            LinkPic.Image = System.Drawing.Icon.ExtractAssociatedIcon(xmlOkuyucu.Value).ToBitmap
+                            ' A program that no longer exists keeps its row; only its icon is
+                            ' skipped, so the rest of the list still loads.
+                            If File.Exists(xmlOkuyucu.Value) Then LinkPic.Image = System.Drawing.Icon.ExtractAssociatedIcon(xmlOkuyucu.Value).ToBitmap
                             item.SubItems.Add(xmlOkuyucu.Value)
 
                             satirAcildi = True
@@ -224,6 +226,7 @@ Partial Public Class Form1
             ' Runs only after a load that completed without an exception.
             SatirSec()
         Catch ex As Exception
+            If xmlOkuyucu IsNot Nothing Then xmlOkuyucu.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -235,9 +238,8 @@ Partial Public Class Form1
         Dim Rnd As New Random
         n = ListView1.Items.Count
         If n = 0 Then Exit Sub
-        ' Random.Next(max) returns 0 to max-1, so the pick falls in 0 to Count-2; with one row
-        ' Next(0) returns 0.
-        SecilenSatir = Rnd.Next(ListView1.Items.Count - 1)
+        ' Random.Next(max) returns 0 to max-1, so any row from 0 to Count-1 can be picked.
+        SecilenSatir = Rnd.Next(ListView1.Items.Count)
         item = ListView1.Items(SecilenSatir)
 
 
@@ -312,13 +314,15 @@ Partial Public Class Form1
                     If (bYaz) Then
                         sUninst = sAltKey.GetValue("DisplayIcon")
                         If Not sUninst = Nothing Then
-                            ' DisplayIcon is used as a file path. A value with an icon index
-                            ' suffix, such as "C:\App\a.exe,0", fails File.Exists and the entry is
-                            ' dropped.
+                            ' DisplayIcon is used as a file path once its icon index suffix and
+                            ' quotes are dropped: "C:\App\a.exe",0 gives C:\App\a.exe.
+                            sUninst = System.Text.RegularExpressions.Regex.Replace(sUninst, ",\s*-?\d+$", "").Trim(""""c)
                             Dim VarmiYokmu As String = File.Exists(sUninst)
                             If VarmiYokmu = True Then
-                                ' Compares against the display name, not against a file name.
-                                If UCase("UNWISE.exe") = UCase(sIsim) Or UCase("uninstall.exe") = UCase(sIsim) Or UCase("uninstal.exe") = UCase(sIsim) Or UCase("unins") = Mid(UCase(sIsim), 1, 5) Then
+                                ' Uninstallers are skipped by the icon's file name.
+                                Dim sDosyaAdi As String = Path.GetFileName(sUninst)
+                                If UCase("UNWISE.exe") = UCase(sDosyaAdi) Or UCase("uninstall.exe") = UCase(sDosyaAdi) Or UCase("uninstal.exe") = UCase(sDosyaAdi) Or UCase("unins") = Mid(UCase(sDosyaAdi), 1, 5) Then
+                                    sAltKey.Close()
                                     Continue For
                                 End If
 
@@ -331,7 +335,9 @@ Partial Public Class Form1
 
                     End If
                 End If
+                sAltKey.Close()
             Next
+            regkey.Close()
 
         Catch ex As Exception
             ' Any failure on a single entry, such as a subkey that cannot be opened, ends the

@@ -76,36 +76,60 @@ Public Class FavoriTestleri
     End Sub
 
     <Fact>
-    Sub ListeYukleyiciler_BozukDosyada()
+    Sub ListeYukleyiciler_BozukDosyadaVeEksikProgramda()
         AcListe()
-        Dim d = GeciciDosyalar("bozuk.xml")
+        Dim d = GeciciDosyalar("bozuk.xml", "a.exe", "b.exe")
         Dim xml = IO.Path.Combine(d, "bozuk.xml")
         f.Dsy_mi_Dzn_mi = True
         f.OpenFileDialog1.FileName = xml
         Assert.Equal(1, Yanitla(DialogResult.OK, Sub() Cagir("ListeYukle")))
         Assert.Empty(f.ListView1.Items)
-        ' Varsayılan liste yükleyicisi hatayı sessizce geçer.
         AlanAyarla("yükle", True)
         AlanAyarla("VarsayilanYol", xml)
-        Assert.Equal(0, Yanitla(DialogResult.OK, Sub() Cagir("ListedenYukle")))
+        Assert.Equal(1, Yanitla(DialogResult.OK, Sub() Cagir("ListedenYukle")))
         Assert.Empty(f.ListView1.Items)
+        ' Ortadaki programı kaldırılmış bir liste: hepsi yüklenir.
+        For Each ad In {"a.exe", "yok.exe", "b.exe"}
+            f.ListView1.Items.Add(ad).SubItems.Add(IO.Path.Combine(d, ad))
+        Next
+        xml = IO.Path.Combine(d, "eksik.xml")
+        AlanAyarla("VarsayilanYol", xml)
+        f.Listeyikaydet()
+        f.Dsy_mi_Dzn_mi = True
+        f.OpenFileDialog1.FileName = xml
+        Yanitla(DialogResult.OK, Sub() Cagir("ListeYukle"))
+        Assert.Equal({"a.exe", "b.exe", "yok.exe"}, Adlar())
+        f.ListView1.Items.Clear()
+        Yanitla(DialogResult.OK, Sub() Cagir("ListedenYukle"))
+        Assert.Equal({"a.exe", "b.exe", "yok.exe"}, Adlar())
     End Sub
 
     <Fact>
     Sub TumExeler_SecilenKlasorVeAltKlasorlerinden()
         AcListe()
-        Dim d = GeciciDosyalar("a.exe", "alt/b.exe", "alt/unins000.exe", "c.txt")
+        Dim d = GeciciDosyalar("a.exe", "alt/b.exe", "alt/unins000.exe", "c.txt", "kilitli/c.exe")
         f.SilBtn.PerformClick()
         f.KlasorGosterFBD.SelectedPath = d
-        Assert.Equal(1, Yanitla(DialogResult.OK, Sub() f.TumProgramBtn.PerformClick()))
+        ' Okunamayan bir alt klasör atlanır (root her klasörü okur: bu iş parçacığı nobody olarak okur).
+        Dim kilitli = IO.Path.Combine(d, "kilitli")
+        Process.Start("chmod", "000 " & kilitli).WaitForExit()
+        Dim fsuid = setfsuid(65534)
+        Try
+            Assert.Equal(1, Yanitla(DialogResult.OK, Sub() f.TumProgramBtn.PerformClick()))
+        Finally
+            setfsuid(fsuid)
+            Process.Start("chmod", "755 " & kilitli).WaitForExit()
+        End Try
         Assert.Equal({"a", "b"}, Adlar())
         Assert.Equal(IO.Path.GetFileName(d), f.DsyAdiCol.Text)
     End Sub
 
+    Private Declare Function setfsuid Lib "libc" (fsuid As Integer) As Integer
+
     <Fact>
     Sub Registry_UninstallAnahtarlariSuzulerekYuklenir()
         AcListe()
-        Dim d = GeciciDosyalar("uygulama.exe", "yama.exe", "unins000.exe")
+        Dim d = GeciciDosyalar("uygulama.exe", "yama.exe", "unins000.exe", "sirali.exe", "arac.exe")
         Dim ana = "Software\Microsoft\Windows\CurrentVersion\Uninstall\"
         Dim girdiler = {
             {"W10T Uygulama", "Deneme Uygulaması", IO.Path.Combine(d, "uygulama.exe")},
@@ -115,7 +139,9 @@ Public Class FavoriTestleri
             {"W10T Simgesiz", "Simgesiz Uygulama", Nothing},
             {"W10T Eksik", "Eksik Simge", IO.Path.Combine(d, "yok.exe")},
             {"W10T Adsiz", "", IO.Path.Combine(d, "yama.exe")},
-            {"W10T Kaldirici", "Deneme Kaldırıcı", IO.Path.Combine(d, "unins000.exe")}}
+            {"W10T Kaldirici", "Deneme Kaldırıcı", IO.Path.Combine(d, "unins000.exe")},
+            {"W10T Sirali", "Simge Sıralı", """" & IO.Path.Combine(d, "sirali.exe") & """,0"},
+            {"W10T Unins Adli", "Uninstaller Aracı", IO.Path.Combine(d, "arac.exe")}}
         Try
             For i = 0 To girdiler.GetLength(0) - 1
                 Using k = Registry.LocalMachine.CreateSubKey(ana & girdiler(i, 0))
@@ -125,7 +151,7 @@ Public Class FavoriTestleri
             Next
             Assert.Equal(0, Yanitla(DialogResult.OK, Sub() f.RegdenYukleBtn.PerformClick()))
             Dim buradan = f.ListView1.Items.Cast(Of ListViewItem).Where(Function(i) i.SubItems(1).Text.StartsWith(d))
-            Assert.Equal({"uygulama"}, buradan.Select(Function(i) i.Text))
+            Assert.Equal({"arac", "sirali", "uygulama"}, buradan.Select(Function(i) i.Text).OrderBy(Function(a) a))
         Finally
             For i = 0 To girdiler.GetLength(0) - 1
                 Registry.LocalMachine.DeleteSubKey(ana & girdiler(i, 0), False)
@@ -144,6 +170,16 @@ Public Class FavoriTestleri
         Assert.Equal({2}, f.ListView1.SelectedIndices.Cast(Of Integer))
         f.SatirSilMn.PerformClick()
         once.RemoveAt(2)
+        Assert.Equal(once, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        ' Birden çok seçili satır
+        f.ListView1.SelectedItems.Clear()
+        f.ListView1.Items(0).Selected = True
+        f.ListView1.Items(2).Selected = True
+        f.ListView1.Items(3).Selected = True
+        Olay(f.ListView1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        once.RemoveAt(3)
+        once.RemoveAt(2)
+        once.RemoveAt(0)
         Assert.Equal(once, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
     End Sub
 
