@@ -127,12 +127,12 @@ Partial Public Class Form1
         Process.Start(KarakterEslestir)
     End Sub
 
-    Private Sub DsyŞifrelemeLLbl_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles DsyŞifrelemeLLbl.LinkClicked
+    Private Sub DsyŞifrelemeLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles DsyŞifrelemeLLbl.LinkClicked
         Dim SifreleDegistir As New ProcessStartInfo("rekeywiz.exe ") 'Şifreleme Değiştir
         Process.Start(SifreleDegistir)
     End Sub
 
-    Private Sub OpenRequestLLbl_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles OpenRequestLLbl.LinkClicked
+    Private Sub OpenRequestLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles OpenRequestLLbl.LinkClicked
         Dim OpenRequest As New ProcessStartInfo("certreq.exe ") 'Open Request
         Process.Start(OpenRequest)
     End Sub
@@ -239,7 +239,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub BulutLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles YazıcıKullLinkLbl.LinkClicked
+    Private Sub YazıcıKullLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles YazıcıKullLinkLbl.LinkClicked
         Try
             Dim YazicıKullanıcı As ProcessStartInfo = New ProcessStartInfo("printui.exe") 'Yazıcı (Printer) Kullanıcı Arabirimi
             Process.Start(YazicıKullanıcı)
@@ -270,7 +270,7 @@ Partial Public Class Form1
         Dim KlasorOlusturmaSihir As ProcessStartInfo = New ProcessStartInfo("C:\windows\system32\shrpubw.exe") 'Klasör Oluşturma Sihirbazı
         Process.Start(KlasorOlusturmaSihir)
     End Sub
-    Private Sub LinkLabel44_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles BilgsyaraYönetimiLLbl.LinkClicked
+    Private Sub BilgsyaraYönetimiLLbl_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles BilgsyaraYönetimiLLbl.LinkClicked
         ' Process.Start(String) goes through the shell, so a .msc file opens in the console
         ' registered for that extension. No executable name is needed.
         Dim targetURL As String = "compmgmt.msc" 'Bilgisayar Yönetimi
@@ -379,10 +379,10 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub GorevZamanlayıcıLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles PlatformModuluLinkLbl.LinkClicked
+    Private Sub PlatformModuluLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles PlatformModuluLinkLbl.LinkClicked
         Try
-            Dim GorevZamanlayıcıLaunc As New ProcessStartInfo("tpm.msc")
-            Process.Start(GorevZamanlayıcıLaunc)
+            Dim PlatformModuluLaunch As New ProcessStartInfo("tpm.msc")
+            Process.Start(PlatformModuluLaunch)
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -420,19 +420,19 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles SysGuvenlikMrkLLbl.LinkClicked
+    Private Sub SysGuvenlikMrkLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles SysGuvenlikMrkLLbl.LinkClicked
         Dim WindowsDefenderLaunch As New ProcessStartInfo("wscui.cpl") 'Windows Güvenlik Merkezi
         Process.Start(WindowsDefenderLaunch)
     End Sub
 
-    Private Sub LinkLabel6_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles IntOzellikGNLLLbl.LinkClicked
+    Private Sub IntOzellikGNLLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles IntOzellikGNLLLbl.LinkClicked
         ' This uses the same hand-off as the IP link: the full applet path goes into
         ' DurumLbl.Text, then DurumLbl_Click is called with this link's arguments.
         DurumLbl.Text = "c:\windows\system32\inetcpl.cpl" 'Internet Seçenekleri
         DurumLbl_Click(sender, e)
     End Sub
 
-    Private Sub LinkLabel45_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SysOzelliklerBILADILLbl.LinkClicked
+    Private Sub SysOzelliklerBILADILLbl_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SysOzelliklerBILADILLbl.LinkClicked
         Dim targetURL As String = "Sysdm.cpl" 'Sistem Özellikleri
         Try
             Process.Start(targetURL)
@@ -441,7 +441,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub LinkLabel11_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AygıtYöneticiLLbl.LinkClicked
+    Private Sub AygıtYöneticiLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AygıtYöneticiLLbl.LinkClicked
         Dim HardwareWizardLaunch As New ProcessStartInfo("hdwwiz.cpl") 'Donanım Ekleme Sihirbazı
         Process.Start(HardwareWizardLaunch)
     End Sub
@@ -471,14 +471,14 @@ Partial Public Class Form1
 
     Private Sub LblEkranÇözünürlüğü_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles EkranÇözünürlüğüLLbl.LinkClicked
         Try
-            Dim Ekranİzinurluğunaİgit As New ProcessStartInfo("desk.cpl") 'Ekran Çözünürlüğünane Git
-            Process.Start(Ekranİzinurluğunaİgit)
+            Dim EkranCozunurluguLaunch As New ProcessStartInfo("desk.cpl") 'Ekran Çözünürlüğünane Git
+            Process.Start(EkranCozunurluguLaunch)
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
         End Try
     End Sub
 
-    Private Sub BloutoothveChzLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles BluetoothveChzLinkLbl.LinkClicked
+    Private Sub BluetoothveChzLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles BluetoothveChzLinkLbl.LinkClicked
         Try
             Dim AygıtlaraBluetoothveChz As New ProcessStartInfo("bthprops.cpl") 'Bluetooth Ve Diğer Aygıtlara
             Process.Start(AygıtlaraBluetoothveChz)
@@ -487,7 +487,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub FlashPlyrLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles BolgeLinkLbl.LinkClicked
+    Private Sub BolgeLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles BolgeLinkLbl.LinkClicked
         Try
             Dim BolgeLaunch As ProcessStartInfo = New ProcessStartInfo("intl.cpl") 'Bölge
             Process.Start(BolgeLaunch)

@@ -10,7 +10,7 @@ Partial Public Class Form1
 
     Private WithEvents columnHeader1 As System.Windows.Forms.ColumnHeader
 
-    Private Sub LinkLabel46_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles YerBilgisiLinkLbl.LinkClicked
+    Private Sub YerBilgisiLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles YerBilgisiLinkLbl.LinkClicked
         Try
             ' The shell resolves the control panel file. Start errors are shown to the user
             ' instead of thrown.
@@ -102,7 +102,7 @@ Partial Public Class Form1
         WinOturumKapat()
     End Sub
 
-    Private Sub PictureBox32_Click(sender As Object, e As EventArgs) Handles KapatPic.Click
+    Private Sub KapatPic_Click(sender As Object, e As EventArgs) Handles KapatPic.Click
         Dim result As DialogResult = MessageBox.Show("Bilgisayar Kapatılsın mı?", "Kapat", MessageBoxButtons.YesNo)
         If result = Windows.Forms.DialogResult.Yes Then
             Call WinKapat()

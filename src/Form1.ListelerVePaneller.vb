@@ -477,7 +477,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles KynTimer3.Tick
+    Private Sub KynTimer3_Tick(sender As Object, e As EventArgs) Handles KynTimer3.Tick
         If PanelSySPro.Height = 0 And PanelDiskİşleri.Height = 0 And PanelEXEMSCPro.Height = 0 And PanelCPL.Height = 0 Then
             If Balon3 = True Then
                 If PanelBileşenHzm.Height < panelBoyu Then
@@ -491,7 +491,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub TKynTimer4_Tick(sender As Object, e As EventArgs) Handles KynTimer4.Tick
+    Private Sub KynTimer4_Tick(sender As Object, e As EventArgs) Handles KynTimer4.Tick
         If PanelSySPro.Height = 0 And PanelDiskİşleri.Height = 0 And PanelBileşenHzm.Height = 0 And PanelCPL.Height = 0 Then
             If Balon4 = True Then
                 If PanelEXEMSCPro.Height < panelBoyu Then
@@ -531,7 +531,7 @@ Partial Public Class Form1
     Private Sub LblBileşenHzm_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LblBileşenHzm.LinkClicked
         BileşenHzmLbl()
     End Sub
-    Private Sub LblSecenekler_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ExeProLinkLbl.LinkClicked
+    Private Sub ExeProLinkLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ExeProLinkLbl.LinkClicked
         ExeProgramLbl()
     End Sub
     Private Sub LblCpl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LblCpl.LinkClicked
@@ -558,14 +558,14 @@ Partial Public Class Form1
     ''' Runs only on SelectedIndexChanged, so the step comes from the list entries; the text is
     ''' converted implicitly to the type of PncSüresi.
     ''' </summary>
-    Private Sub ComboTS_TextChanged(sender As Object, e As EventArgs) Handles ComboTS.SelectedIndexChanged
+    Private Sub ComboTS_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboTS.SelectedIndexChanged
         PncSüresi = ComboTS.Text.ToString
     End Sub
 #End Region
 
 #Region "PANELLER ALT YAN GÖRÜNÜM"
 
-    Private Sub CevirBtn_Click(sender As Object, e As EventArgs) Handles CevirBtnMN.Click
+    Private Sub CevirBtnMN_Click(sender As Object, e As EventArgs) Handles CevirBtnMN.Click
         If CheckBox1.Checked = False Then
             CheckBox1.Checked = True
         Else
@@ -622,7 +622,7 @@ Partial Public Class Form1
         ExeProLinkLbl.Width = 486
         LblCpl.Width = 486
     End Sub
-    Private Sub KlasörSeçenekleriLLbl_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles KlasörSeçenekleriLLbl.LinkClicked
+    Private Sub KlasörSeçenekleriLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles KlasörSeçenekleriLLbl.LinkClicked
         On Error Resume Next
         DurumLbl.Text = UygulamaYolu & "\reg\KlasorSecenekleri.lnk"
         DurumLbl_Click(sender, e)
@@ -706,7 +706,7 @@ Partial Public Class Form1
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-    Private Sub DeoplananParolaLLbl_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles DeoplananParolaLLbl.LinkClicked
+    Private Sub DeoplananParolaLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles DeoplananParolaLLbl.LinkClicked
         Dim ProcsInfo As New ProcessStartInfo("credwiz.exe")
         Process.Start(ProcsInfo)
     End Sub
