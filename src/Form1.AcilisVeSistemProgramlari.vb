@@ -35,7 +35,7 @@ Partial Public Class Form1
         SaveSetting(Application.ProductName, Application.ProductName, "Üst", CStr(Me.Top))
         SaveSetting(Application.ProductName, Application.ProductName, "Sol", CStr(Me.Left))
         SaveSetting(Application.ProductName, Application.ProductName, "Tab index", CStr(TabControl1.SelectedIndex))
-        SaveSetting(Application.ProductName, Application.ProductName, "pencere animasyon süresi", ComboTS.Text.ToString)
+        SaveSetting(Application.ProductName, Application.ProductName, "pencere animasyon süresi", ComboTS.Text)
         ' Opacity is rate/100, so the 65 steps run from 1.30 down to 0.02. Values above 1 leave
         ' the window fully opaque for the first steps. At 13 ms each, closing is held for about
         ' 0.85 s on the UI thread.
@@ -111,12 +111,12 @@ Partial Public Class Form1
         ' This lists the same folder a second time.
         Button3_Click(sender, e)
 
-        ComboTS.Text = CStr(GetSetting(Application.ProductName, Application.ProductName, "pencere animasyon süresi", CStr(10)))
+        ComboTS.Text = GetSetting(Application.ProductName, Application.ProductName, "pencere animasyon süresi", CStr(10))
         ' An empty stored value falls back to 20. A non-numeric value still makes CInt throw.
         If ComboTS.Text = "" Then
             ComboTS.Text = 20
         End If
-        PncSüresi = CInt(ComboTS.Text.ToString)
+        PncSüresi = CInt(ComboTS.Text)
 
         PanelDiskİşleri.Height = 0
         PanelBileşenHzm.Height = 0
@@ -195,9 +195,8 @@ Partial Public Class Form1
         End Try
     End Sub
     Private Sub BluetoothBtn_Click(sender As Object, e As EventArgs) Handles BluetoothBtn.Click
-        Dim AppAdi As String = "fsquirt"
         Try
-            Process.Start(AppAdi)
+            Process.Start("fsquirt")
         Catch ex As Exception
             MessageBox.Show("Bir hata oluştu " & Environment.NewLine & ex.Message, "UygulamaBaşlat", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -306,20 +305,12 @@ Partial Public Class Form1
                     Case XmlNodeType.Text
                         If Alan = "ParçaAdı" Then anaDugum.Text = xdoc.Value
                         If Alan = "Yol" Then
-                            'ListViewItem Sub olmasını sağlama
-                            Dim lsttemp As New List(Of String)
-                            lsttemp.Add(xdoc.Value)
-
                             Dim aTemp As String = IO.Path.GetFileName(xdoc.Value)
                             ' Uninstaller programs are skipped: either the exact names, or any
                             ' file whose first five letters are UNINS, e.g. unins000.exe.
                             If UCase("UNWISE.exe") = UCase(aTemp) Or UCase("uninstall.exe") = UCase(aTemp) Or UCase("uninstal.exe") = UCase(aTemp) Or UCase("unins") = Mid(UCase(aTemp), 1, 5) Then
                                 'Kaldır ve unist.exe eşleşirse ata
                             Else
-                                Dim sUzanti As String = IO.Path.GetExtension(xdoc.Value)
-
-                                sUzanti = sUzanti.ToUpper
-
                                 Dim item As ListViewItem = ListView1.Items.Add(aTemp, GetIcon(xdoc.Value, imageList1))
                                 intIndex += 1
                                 ' LinkPic ends up showing the icon of the last existing path added.
@@ -446,7 +437,7 @@ Partial Public Class Form1
 
             LWSonCalisilanDsy.Items.Clear()
 
-            Dim theItem As ListViewItem = New ListViewItem()
+            Dim theItem As ListViewItem
 
             ' Each file directly inside StartupPath\LinkYol becomes a row. The name without
             ' extension is shown, and the full path is kept in SubItems(1) for the selection
@@ -501,9 +492,7 @@ Partial Public Class Form1
             ' Each chosen file goes to DosyalariYukle alone in a one-element array, so rows and
             ' icons are added in selection order.
             For i As Integer = 0 To OpenFileDialog1.FileNames.Length - 1
-                Dim lsttemp As New List(Of String)
-                lsttemp.Add(OpenFileDialog1.FileNames(i))
-                DosyalariYukle(lsttemp.ToArray)
+                DosyalariYukle({OpenFileDialog1.FileNames(i)})
             Next
         End If
     End Sub

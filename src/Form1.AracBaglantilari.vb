@@ -273,9 +273,8 @@ Partial Public Class Form1
     Private Sub BilgsyaraYönetimiLLbl_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles BilgsyaraYönetimiLLbl.LinkClicked
         ' Process.Start(String) goes through the shell, so a .msc file opens in the console
         ' registered for that extension. No executable name is needed.
-        Dim targetURL As String = "compmgmt.msc" 'Bilgisayar Yönetimi
         Try
-            Process.Start(targetURL)
+            Process.Start("compmgmt.msc") 'Bilgisayar Yönetimi
         Catch ex As System.Exception
             ' The error text goes on a second line under a fixed caption, with the error icon,
             ' unlike the plain messages from the other handlers.
@@ -433,9 +432,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SysOzelliklerBILADILLbl_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SysOzelliklerBILADILLbl.LinkClicked
-        Dim targetURL As String = "Sysdm.cpl" 'Sistem Özellikleri
         Try
-            Process.Start(targetURL)
+            Process.Start("Sysdm.cpl") 'Sistem Özellikleri
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show("Bir hata oluştu " & Environment.NewLine & ex.Message, "UygulamaBaşlat", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -184,17 +184,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub UEFBtn_Click(sender As Object, e As EventArgs) Handles UEFBtn.Click
-        Dim A As String
         ' The help file must sit next to the executable.
-        A = Application.StartupPath & "\BiosHelp.chm"
-        System.Diagnostics.Process.Start(A)
+        System.Diagnostics.Process.Start(Application.StartupPath & "\BiosHelp.chm")
     End Sub
 
     Private Sub TabControl1_KeyDown(sender As Object, e As KeyEventArgs) Handles TabControl1.KeyDown
         If e.KeyData = (Keys.X Or Keys.Control) Then
-            Dim SubTduyuru As String
-            SubTduyuru = Application.StartupPath & "\BiosHelp.chm"
-            System.Diagnostics.Process.Start(SubTduyuru)
+            System.Diagnostics.Process.Start(Application.StartupPath & "\BiosHelp.chm")
         End If
     End Sub
 
@@ -203,9 +199,7 @@ Partial Public Class Form1
         If (m.Msg = &H100) Then
             Dim key As Keys = CType(m.WParam, Keys)
             If (key = Keys.Y) And (My.Computer.Keyboard.CtrlKeyDown) Then
-                Dim SubTduyuru As String
-                SubTduyuru = Application.StartupPath & "\BiosHelp.chm"
-                System.Diagnostics.Process.Start(SubTduyuru)
+                System.Diagnostics.Process.Start(Application.StartupPath & "\BiosHelp.chm")
                 ' True marks the key as handled, so it is not passed on.
                 Return True
 
@@ -218,9 +212,7 @@ Partial Public Class Form1
 
     Private Sub UEFBtn_MouseDown(sender As Object, e As MouseEventArgs) Handles UEFBtn.MouseDown
         If e.Button = MouseButtons.Right Then
-            Dim SubTduyuru As String
-            SubTduyuru = Application.StartupPath & "\BiosHelp.chm"
-            System.Diagnostics.Process.Start(SubTduyuru)
+            System.Diagnostics.Process.Start(Application.StartupPath & "\BiosHelp.chm")
         End If
 
     End Sub

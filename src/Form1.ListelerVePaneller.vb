@@ -25,17 +25,14 @@ Partial Public Class Form1
         ' ExtractAssociatedIcon throws for a path that no longer exists; this skips that step and
         ' leaves the labels already set.
         On Error Resume Next
-        Dim fi = New ListViewItem
-        fi = ListView1.FocusedItem
-        Dim sira As Integer
+        Dim fi As ListViewItem
         ' Walks every row, so with several rows selected the last selected one wins.
         For i = 0 To ListView1.Items.Count - 1
             fi = ListView1.Items(i)
-            sira = i
             If fi.Selected = True Then
                 LblSecilenLink.Text = ListView1.Items(i).SubItems(1).Text
                 ' Shown as "index - name", for example "3 - notepad.exe".
-                indLbl.Text = sira & " - " & ListView1.Items(i).SubItems(0).Text
+                indLbl.Text = i & " - " & ListView1.Items(i).SubItems(0).Text
                 LinkPic.Image = System.Drawing.Icon.ExtractAssociatedIcon(ListView1.Items(i).SubItems(1).Text).ToBitmap
             End If
 
@@ -115,7 +112,7 @@ Partial Public Class Form1
                 .WriteStartElement("ParçaAdı")
 
 
-                Dim item As ListViewItem = New ListViewItem
+                Dim item As ListViewItem
                 ' Every row must have a second subitem holding the path. A row becomes
                 ' <ParçaAdı><ParçaAdı>x.exe</ParçaAdı><Yol>C:\App\x.exe</Yol></ParçaAdı>.
                 For Each item In ListView1.Items
@@ -191,10 +188,6 @@ Partial Public Class Form1
 
                         If elementAdi = "Yol" Then
 
-                            'Array Oluştur
-                            Dim dosyaYollari As List(Of String) = New List(Of String)()
-                            dosyaYollari.Add(xmlOkuyucu.Value)
-
                             Dim sDosyaAdi As String = System.IO.Path.GetFileName(xmlOkuyucu.Value)
                             ' Uninstallers are skipped by file name, ignoring case; "unins"
                             ' matches any name starting with those five letters, such as
@@ -203,9 +196,6 @@ Partial Public Class Form1
 
                                 Continue While
                             End If
-
-                            Dim sDosyaUzant As String = System.IO.Path.GetExtension(xmlOkuyucu.Value)
-                            sDosyaUzant = sDosyaUzant.ToUpper
 
                             ' The visible text is always the file name from the path; the stored
                             ' name only goes to li.
@@ -233,7 +223,7 @@ Partial Public Class Form1
 
     Private Sub SatirSec()
         On Error Resume Next
-        Dim n, TopCtr As Int32
+        Dim n As Int32
         Dim item As ListViewItem
         Dim Rnd As New Random
         n = ListView1.Items.Count
@@ -244,9 +234,8 @@ Partial Public Class Form1
 
 
         item.Selected = True
-        TopCtr = SecilenSatir
         ' Scrolls so the picked row is at the top of the view.
-        ListView1.TopItem = ListView1.Items(TopCtr)
+        ListView1.TopItem = ListView1.Items(SecilenSatir)
         LblSecilenLink.Text = ListView1.Items(SecilenSatir).SubItems(1).Text
         ListView1.Focus()
     End Sub
@@ -317,8 +306,7 @@ Partial Public Class Form1
                             ' DisplayIcon is used as a file path once its icon index suffix and
                             ' quotes are dropped: "C:\App\a.exe",0 gives C:\App\a.exe.
                             sUninst = System.Text.RegularExpressions.Regex.Replace(sUninst, ",\s*-?\d+$", "").Trim(""""c)
-                            Dim VarmiYokmu As String = File.Exists(sUninst)
-                            If VarmiYokmu = True Then
+                            If File.Exists(sUninst) Then
                                 ' Uninstallers are skipped by the icon's file name.
                                 Dim sDosyaAdi As String = Path.GetFileName(sUninst)
                                 If UCase("UNWISE.exe") = UCase(sDosyaAdi) Or UCase("uninstall.exe") = UCase(sDosyaAdi) Or UCase("uninstal.exe") = UCase(sDosyaAdi) Or UCase("unins") = Mid(UCase(sDosyaAdi), 1, 5) Then
@@ -327,9 +315,7 @@ Partial Public Class Form1
                                 End If
 
                                 'Array Oluştur ve diziyi Listview1`'in içine aktar.
-                                Dim dosyaYollari As List(Of String) = New List(Of String)()
-                                dosyaYollari.Add(sUninst)
-                                DosyalariYukle(dosyaYollari.ToArray())
+                                DosyalariYukle({sUninst})
                             End If
                         End If
 
@@ -559,7 +545,7 @@ Partial Public Class Form1
     ''' converted implicitly to the type of PncSüresi.
     ''' </summary>
     Private Sub ComboTS_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboTS.SelectedIndexChanged
-        PncSüresi = ComboTS.Text.ToString
+        PncSüresi = ComboTS.Text
     End Sub
 #End Region
 
@@ -748,11 +734,8 @@ Partial Public Class Form1
         Process.Start(ProcsInfo)
     End Sub
     Private Sub BlutoothDsyAktarLLbl_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles BlutoothDsyAktarLLbl.LinkClicked
-        Dim myProcess As String
-        myProcess = "fsquirt"
         Try
-
-            Process.Start(myProcess)
+            Process.Start("fsquirt")
         Catch ex As Exception
             MessageBox.Show("Bir hata oluştu " + Environment.NewLine + ex.Message, "UygulamaBaşlat", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
