@@ -20,8 +20,7 @@ Partial Public Class Form1
     ''' </summary>
     Public eleman As ListViewItem
     ''' <summary>
-    ''' The single As clause applies to both names, so both fields are Boolean and both start as
-    ''' False.
+    ''' A Boolean field, so it starts as False.
     ''' </summary>
     Public Dsy_mi_Dzn_mi As Boolean
     ''''''''''''''DENETİM MASASI KONTROLLERİ
