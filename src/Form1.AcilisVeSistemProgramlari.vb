@@ -305,13 +305,13 @@ Partial Public Class Form1
                     Case XmlNodeType.Text
                         If Alan = "ParçaAdı" Then anaDugum.Text = xdoc.Value
                         If Alan = "Yol" Then
-                            Dim aTemp As String = IO.Path.GetFileName(xdoc.Value)
+                            Dim sDosyaAdi As String = IO.Path.GetFileName(xdoc.Value)
                             ' Uninstaller programs are skipped: either the exact names, or any
                             ' file whose first five letters are UNINS, e.g. unins000.exe.
-                            If UCase("UNWISE.exe") = UCase(aTemp) Or UCase("uninstall.exe") = UCase(aTemp) Or UCase("uninstal.exe") = UCase(aTemp) Or UCase("unins") = Mid(UCase(aTemp), 1, 5) Then
+                            If UCase("UNWISE.exe") = UCase(sDosyaAdi) Or UCase("uninstall.exe") = UCase(sDosyaAdi) Or UCase("uninstal.exe") = UCase(sDosyaAdi) Or UCase("unins") = Mid(UCase(sDosyaAdi), 1, 5) Then
                                 'Kaldır ve unist.exe eşleşirse ata
                             Else
-                                Dim item As ListViewItem = ListView1.Items.Add(aTemp, GetIcon(xdoc.Value, imageList1))
+                                Dim item As ListViewItem = ListView1.Items.Add(sDosyaAdi, GetIcon(xdoc.Value, imageList1))
                                 intIndex += 1
                                 ' LinkPic ends up showing the icon of the last existing path added.
                                 If File.Exists(xdoc.Value) Then LinkPic.Image = Icon.ExtractAssociatedIcon(xdoc.Value).ToBitmap
@@ -460,13 +460,13 @@ Partial Public Class Form1
 
     Private Sub LWSonCalisilanDsy_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LWSonCalisilanDsy.SelectedIndexChanged
         Dim Sira As Integer
-        Dim SatirNo As ListViewItem
+        Dim Satir As ListViewItem
 
         ' Every row is scanned, so with several rows selected the last one wins. If none is
         ' selected, the labels keep their previous values.
         For Sira = 0 To LWSonCalisilanDsy.Items.Count - 1
-            SatirNo = Me.LWSonCalisilanDsy.Items(Sira)
-            If SatirNo.Selected = True Then
+            Satir = Me.LWSonCalisilanDsy.Items(Sira)
+            If Satir.Selected = True Then
                 LblLink.Text = LWSonCalisilanDsy.Items(Sira).SubItems(1).Text
                 Lblindex.Text = Sira & " - " & LWSonCalisilanDsy.Items(Sira).SubItems(0).Text
             End If
