@@ -307,13 +307,7 @@ Partial Public Class Form1
                             ' quotes are dropped: "C:\App\a.exe",0 gives C:\App\a.exe.
                             sUninst = System.Text.RegularExpressions.Regex.Replace(sUninst, ",\s*-?\d+$", "").Trim(""""c)
                             If File.Exists(sUninst) Then
-                                ' Uninstallers are skipped by the icon's file name.
-                                Dim sDosyaAdi As String = Path.GetFileName(sUninst)
-                                If UCase("UNWISE.exe") = UCase(sDosyaAdi) Or UCase("uninstall.exe") = UCase(sDosyaAdi) Or UCase("uninstal.exe") = UCase(sDosyaAdi) Or UCase("unins") = Mid(UCase(sDosyaAdi), 1, 5) Then
-                                    sAltKey.Close()
-                                    Continue For
-                                End If
-
+                                ' DosyalariYukle skips uninstallers by the icon's file name.
                                 'Array Oluştur ve diziyi Listview1`'in içine aktar.
                                 DosyalariYukle({sUninst})
                             End If
